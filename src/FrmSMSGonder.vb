@@ -90,7 +90,7 @@ Public Class FrmSMSGonder
                     If InStr(LcSheet.Range(xAlan).Value().ToString, "SOYADI", CompareMethod.Text) > 0 And txtSoyadCell.Text.Length = 0 Then txtSoyadCell.Text = LcKontrol.Fc_Sutun(xcell)
 
                     If InStr(LcSheet.Range(xAlan).Value().ToString, "FIRMA", CompareMethod.Text) > 0 And txtOzel1Cell.Text.Length = 0 Then txtOzel1Cell.Text = LcKontrol.Fc_Sutun(xcell)
-                    If InStr(LcSheet.Range(xAlan).Value().ToString, "FİRMA", CompareMethod.Text) > 0 And txtOzel2Cell.Text.Length = 0 Then txtOzel1Cell.Text = LcKontrol.Fc_Sutun(xcell)
+                    If InStr(LcSheet.Range(xAlan).Value().ToString, "FİRMA", CompareMethod.Text) > 0 And txtOzel1Cell.Text.Length = 0 Then txtOzel1Cell.Text = LcKontrol.Fc_Sutun(xcell)
                 End If
             Next
         Next

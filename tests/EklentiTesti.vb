@@ -39,13 +39,13 @@ Public MustInherit Class EklentiTesti
     End Function
 
     ''' <summary>Starts the gateway stand-in on a free port, with one account, and points the settings at it.</summary>
-    Protected Function GecitBaslat() As SmsGateway.Gecit
+    Protected Function GecitBaslat(Optional ByVal kredi As Integer = 10) As SmsGateway.Gecit
         Dim LcDinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         LcDinleyici.Start()
         Dim LcPort As Integer = CType(LcDinleyici.LocalEndpoint, Net.IPEndPoint).Port
         LcDinleyici.Stop()
         Dim LcHesaplar As String = Path.Combine(Klasor, "hesaplar.txt")
-        File.WriteAllLines(LcHesaplar, {"deniz;12345;10;DENIZ BILISIM,DENIZ"})
+        File.WriteAllLines(LcHesaplar, {"deniz;12345;" & kredi.ToString() & ";DENIZ BILISIM,DENIZ"})
         Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & LcPort.ToString() & "/smsgw-ws/")
         Return New SmsGateway.Gecit(LcPort, LcHesaplar)
     End Function

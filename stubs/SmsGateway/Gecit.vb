@@ -51,6 +51,13 @@ Public Class Gecit
         LcDinleyici.BeginGetContext(AddressOf PbIstek, Nothing)
     End Sub
 
+    ''' <summary>The texts of a package, one a number, as they were sent.</summary>
+    Public Function Metinler(ByVal id As Integer) As String()
+        SyncLock LcHesaplar
+            Return LcPaketler.First(Function(p) p.Id = id).Metinler.ToArray()
+        End SyncLock
+    End Function
+
     Public Sub Durdur()
         LcDinleyici.Close()
     End Sub
