@@ -42,7 +42,7 @@ Public Class FrmSmsDurumRapor
                 ListSecili.Items(lstcounter).SubItems.Add(IIf(thedata(10) = "0", "", thedata(10)))
                 Diger += CInt(thedata(10))
                 ListSecili.Items(lstcounter).SubItems.Add(IIf(thedata(11) = "0.0", "", thedata(11)))
-                Iade += CInt(Replace(thedata(11), ".", ","))
+                Iade += CInt(Val(thedata(11)))
 
                 lstcounter += 1
 

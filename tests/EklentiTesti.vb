@@ -45,7 +45,7 @@ Public MustInherit Class EklentiTesti
         Dim LcPort As Integer = CType(LcDinleyici.LocalEndpoint, Net.IPEndPoint).Port
         LcDinleyici.Stop()
         Dim LcHesaplar As String = Path.Combine(Klasor, "hesaplar.txt")
-        File.WriteAllLines(LcHesaplar, {"deniz;12345;" & kredi.ToString() & ";DENIZ BILISIM,DENIZ"})
+        File.WriteAllLines(LcHesaplar, {"deniz;12345;" & kredi.ToString() & ";DENIZ BILISIM,DENIZ", "YOUR_SMS_USERNAME;YOUR_SMS_PASSWORD;10;ORNEK FIRMA"})
         Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & LcPort.ToString() & "/smsgw-ws/")
         Return New SmsGateway.Gecit(LcPort, LcHesaplar)
     End Function
