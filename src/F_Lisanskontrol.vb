@@ -14,6 +14,7 @@ Public Class F_LisansKontrol
             Return
         End If
         Dim CnString As String = "Data Source=203.0.113.10;Initial Catalog=MsAccessLisansDB; User Id=<DB_USER_ID>;Password=<DB_PASSWORD>"
+        CnString = FcSunucuAyari(CnString, "203.0.113.10", "sql")
         Dim Cn As New SqlConnection(CnString)
         Cn.Open()
         Dim daFirma As SqlDataAdapter

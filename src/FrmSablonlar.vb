@@ -26,6 +26,7 @@ Public Class FrmSablonlar
         On Error GoTo Hata
         Dim md1 As New System.Data.SqlClient.SqlConnection("Data Source=203.0.113.10;Initial Catalog=YOUR_DATABASE; User Id=YOUR_USER_ID;" + _
                                "Password=YOUR_PASSWORD")
+        md1.ConnectionString = FcSunucuAyari(md1.ConnectionString, "203.0.113.10", "sql")
 
         md1.Open()
 

@@ -181,6 +181,16 @@ Module GenelFonksiyonlar
         End Select
     End Function
 
+    ''' <summary>
+    ''' LcDeger with LcAdres replaced by the address that TheFile.ini's [sunucu] holds under
+    ''' LcAnahtar; unchanged where none is set.
+    ''' </summary>
+    Public Function FcSunucuAyari(ByVal LcDeger As String, ByVal LcAdres As String, ByVal LcAnahtar As String) As String
+        Dim LcSunucu As String = New IniFile(Environment.GetEnvironmentVariable("UserProfile") & "\TheFile.ini").ReadValue("sunucu", LcAnahtar)
+        If LcSunucu.Length = 0 Then Return LcDeger
+        Return LcDeger.Replace(LcAdres, LcSunucu)
+    End Function
+
     Public Function FcSMSSifre() As String
         FcSMSSifre = "YOUR_SMS_PASSWORD"
     End Function

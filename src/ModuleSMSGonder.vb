@@ -11,9 +11,7 @@ Module ModuleSMSGonder
         Dim replyString As String
         'https://smsgw.mutlucell.com/smsgw-ws/sndblkex
         On Error GoTo HataVar
-        ' [sunucu] sms in TheFile.ini, where set, takes the place of the gateway's address.
-        Dim LcSunucu As String = New IniFile(Environment.GetEnvironmentVariable("UserProfile") & "\TheFile.ini").ReadValue("sunucu", "sms")
-        If LcSunucu.Length > 0 Then PostAddress = PostAddress.Replace("https://smsgw.mutlucell.com/smsgw-ws/", LcSunucu)
+        PostAddress = FcSunucuAyari(PostAddress, "https://smsgw.mutlucell.com/smsgw-ws/", "sms")
         Dim myWebClient As New WebClient()
         Dim myXML As Byte() = Encoding.UTF8.GetBytes(xmlData)
         reply = myWebClient.UploadData(PostAddress, "POST", myXML)

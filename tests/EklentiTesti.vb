@@ -38,12 +38,28 @@ Public MustInherit Class EklentiTesti
         Return kap.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, {DirectCast(c, Button)}, Dugmeler(c)))
     End Function
 
-    ''' <summary>Starts the gateway stand-in on a free port, with one account, and points the settings at it.</summary>
-    Protected Function GecitBaslat(Optional ByVal kredi As Integer = 10) As SmsGateway.Gecit
+    Protected Shared Function BosPort() As Integer
         Dim LcDinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         LcDinleyici.Start()
-        Dim LcPort As Integer = CType(LcDinleyici.LocalEndpoint, Net.IPEndPoint).Port
+        BosPort = CType(LcDinleyici.LocalEndpoint, Net.IPEndPoint).Port
         LcDinleyici.Stop()
+    End Function
+
+    ''' <summary>Starts the SQL Server stand-in on a free port with these templates (name, HTML), and points the settings at it.</summary>
+    Protected Function SqlBaslat(ParamArray sablonlar As String()) As SqlServer.TdsSunucu
+        Dim LcKlasor As String = Path.Combine(Klasor, "sablonlar")
+        Directory.CreateDirectory(LcKlasor)
+        For i As Integer = 0 To sablonlar.Length - 1 Step 2
+            File.WriteAllText(Path.Combine(LcKlasor, sablonlar(i)), sablonlar(i + 1))
+        Next
+        Dim LcPort As Integer = BosPort()
+        Ayarlar.WriteValue("sunucu", "sql", "127.0.0.1," & LcPort.ToString())
+        Return New SqlServer.TdsSunucu(LcPort, LcKlasor)
+    End Function
+
+    ''' <summary>Starts the gateway stand-in on a free port, with one account, and points the settings at it.</summary>
+    Protected Function GecitBaslat(Optional ByVal kredi As Integer = 10) As SmsGateway.Gecit
+        Dim LcPort As Integer = BosPort()
         Dim LcHesaplar As String = Path.Combine(Klasor, "hesaplar.txt")
         File.WriteAllLines(LcHesaplar, {"deniz;12345;" & kredi.ToString() & ";DENIZ BILISIM,DENIZ", "YOUR_SMS_USERNAME;YOUR_SMS_PASSWORD;10;ORNEK FIRMA"})
         Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & LcPort.ToString() & "/smsgw-ws/")
