@@ -15,6 +15,9 @@ Public MustInherit Class EklentiTesti
         Environment.SetEnvironmentVariable("UserProfile", Klasor)
     End Sub
 
+    ''' <summary>What stops the servers the test started, run by Dispose.</summary>
+    Protected ReadOnly Durdurulacaklar As New List(Of Action)
+
     Protected ReadOnly Property Ayarlar As New ExcelMesajSistemi.IniFile(Path.Combine(Klasor, "TheFile.ini"))
 
     ''' <summary>Starts the host with the add-in on a sheet of these CSV lines.</summary>
@@ -54,7 +57,9 @@ Public MustInherit Class EklentiTesti
         Next
         Dim LcPort As Integer = BosPort()
         Ayarlar.WriteValue("sunucu", "sql", "127.0.0.1," & LcPort.ToString())
-        Return New SqlServer.TdsSunucu(LcPort, LcKlasor)
+        Dim LcSunucu As New SqlServer.TdsSunucu(LcPort, LcKlasor)
+        Durdurulacaklar.Add(AddressOf LcSunucu.Durdur)
+        Return LcSunucu
     End Function
 
     ''' <summary>Starts the gateway stand-in on a free port, with one account, and points the settings at it.</summary>
@@ -63,10 +68,13 @@ Public MustInherit Class EklentiTesti
         Dim LcHesaplar As String = Path.Combine(Klasor, "hesaplar.txt")
         File.WriteAllLines(LcHesaplar, {"deniz;12345;" & kredi.ToString() & ";DENIZ BILISIM,DENIZ", "YOUR_SMS_USERNAME;YOUR_SMS_PASSWORD;10;ORNEK FIRMA"})
         Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & LcPort.ToString() & "/smsgw-ws/")
-        Return New SmsGateway.Gecit(LcPort, LcHesaplar)
+        Dim LcGecit As New SmsGateway.Gecit(LcPort, LcHesaplar)
+        Durdurulacaklar.Add(AddressOf LcGecit.Durdur)
+        Return LcGecit
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Durdurulacaklar.ForEach(Sub(d) d())
         For Each LcForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
             LcForm.Dispose()
         Next

@@ -7,6 +7,10 @@ Public Class MailTestleri
 
     Private ReadOnly LcSunucu As SimpleSmtpServer = SimpleSmtpServer.Start()
 
+    Public Sub New()
+        Durdurulacaklar.Add(AddressOf LcSunucu.Dispose)
+    End Sub
+
     Private Sub PbAyarlariDoldur(ByVal form As FrmTopluMail, ByVal adres As String)
         form.txtGonderenAd.Text = "Deniz Bilişim"
         form.txtMailAdres.Text = adres
@@ -128,8 +132,4 @@ Public Class MailTestleri
         Assert.Equal(0, LcSunucu.ReceivedEmailCount)
     End Sub
 
-    Public Overloads Sub Dispose()
-        LcSunucu.Dispose()
-        MyBase.Dispose()
-    End Sub
 End Class

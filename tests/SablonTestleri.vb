@@ -112,8 +112,4 @@ Public Class SablonTestleri
         Assert.Equal("<h1>Bahar Ürünleri</h1>", LcGosterilen)
     End Sub
 
-    Public Overloads Sub Dispose()
-        LcSunucu?.Durdur()
-        MyBase.Dispose()
-    End Sub
 End Class

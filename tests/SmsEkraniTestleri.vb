@@ -173,8 +173,4 @@ Public Class SmsEkraniTestleri
         Assert.Equal("05324445566,05324445566,02125556677,02125556677,", LcForm.FcCepler())
     End Sub
 
-    Public Overloads Sub Dispose()
-        LcGecit?.Durdur()
-        MyBase.Dispose()
-    End Sub
 End Class

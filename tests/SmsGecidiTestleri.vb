@@ -5,7 +5,9 @@ Imports ExcelMesajSistemi
 Public Class SmsGecidiTestleri
     Inherits EklentiTesti
 
-    Private ReadOnly LcGecit As SmsGateway.Gecit = GecitBaslat()
+    Public Sub New()
+        GecitBaslat()
+    End Sub
 
     <Fact>
     Public Sub Gonderim_KrediyiDusurur_RaporaVePaketDetayinaGirer()
@@ -34,8 +36,4 @@ Public Class SmsGecidiTestleri
         Assert.Equal("5321112233 4" & vbLf, SmsPaketDurumRapor("deniz", "12345", "1"))
     End Sub
 
-    Public Overloads Sub Dispose()
-        LcGecit.Durdur()
-        MyBase.Dispose()
-    End Sub
 End Class

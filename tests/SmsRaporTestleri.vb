@@ -125,8 +125,4 @@ Public Class SmsRaporTestleri
         Assert.Equal("5550000001 3" & vbLf & "5550000002 3" & vbLf, SmsPaketDurumRapor("YOUR_SMS_USERNAME", "YOUR_SMS_PASSWORD", "1"))
     End Sub
 
-    Public Overloads Sub Dispose()
-        LcGecit.Durdur()
-        MyBase.Dispose()
-    End Sub
 End Class
