@@ -17,17 +17,11 @@ Namespace Scripting
         End Function
 
         Public Function GetDrive(ByVal surucu As String) As Drive
-            Return New Drive(surucu)
+            Return New Drive()
         End Function
     End Class
 
     Public Class Drive
-        Public Sub New(ByVal kok As String)
-            Path = kok
-        End Sub
-
-        Public ReadOnly Property Path As String
-
         ''' <summary>The first 32 bits of this machine's id, as a volume serial number is.</summary>
         Public ReadOnly Property SerialNumber As Integer
             Get
