@@ -115,7 +115,7 @@ Partial Class FrmKonturAlim
         '
         Me.txtSMSSifre.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold)
         Me.txtSMSSifre.Location = New System.Drawing.Point(143, 44)
-        Me.txtSMSSifre.Multiline = True
+        Me.txtSMSSifre.Multiline = False
         Me.txtSMSSifre.Name = "txtSMSSifre"
         Me.txtSMSSifre.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtSMSSifre.Size = New System.Drawing.Size(89, 22)

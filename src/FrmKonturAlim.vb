@@ -6,7 +6,7 @@ Public Class FrmKonturAlim
         'Burda ModuleSMSGonder deki bir fonksiyon ile sms kullanici bilgileri kontrol ediliyor.
         On Error Resume Next
         If txtSMSKullanici.Text.Length = 0 Or txtSMSSifre.Text.Length = 0 Then
-            MsgBox("Lütfen kullanıcı ve şifre bilgilerini giriniz.", vbRetryCancel, "Uyarı")
+            MsgBox("Lütfen kullanıcı ve şifre bilgilerini giriniz.", vbInformation, "Uyarı")
         Else
             Dim TheFile As IniFile
             Dim SonucSms As String
@@ -25,7 +25,7 @@ Public Class FrmKonturAlim
                 UserPassword = txtSMSSifre.Text
 
                 TheFile.WriteValue("sms", "kullanici", UserKodu)
-                TheFile.WriteValue("sms", "sifre", UserPassword)
+                TheFile.WriteValue("sms", "sifre", FcSifrele(UserPassword))
 
                 WebBrowser1.Navigate("https://login.mutlucell.com/creditbuy/?un=" & txtSMSKullanici.Text)
             End If
@@ -46,13 +46,14 @@ Public Class FrmKonturAlim
 
         LcAccsValue = TheFile.ReadValue("sms", "sifre")
 
-        txtSMSSifre.Text = LcAccsValue
+        txtSMSSifre.Text = FcSifreCoz(LcAccsValue)
 
         'Burda kontör alımlarını kontrol ediyoruz. kullanıcı daha önce kontör almışsa bunu bir txt kutuda gösteriyoruz.
         Dim SonucSms As String
 
         SonucSms = KonturSayisi(txtSMSKullanici.Text, txtSMSSifre.Text)
 
+        If SonucSms = "53" Or SonucSms = "23" Then SonucSms = "" 'Kullanıcı hatalı ise bakiye gösterilmez
         txtHesapAdet.Text = Replace(Mid(SonucSms, 2, 10), ".0", "")
 
         If txtSMSKullanici.Text.Length() > 2 Then

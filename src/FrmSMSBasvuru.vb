@@ -17,7 +17,10 @@ Public Class FrmSMSBasvuru
         mesaj = "SMS BAŞVURU : " + txtAd.Text + " ," + txtkurum.Text + ", " + txtcep.Text + " ," + txtemail.Text + " ," + txtbaslik.Text
 
         ' The last date is one day after Now.
-        SMSIleriTarih("YOUR_SMS_USERNAME", "YOUR_SMS_PASSWORD", mesaj.ToString, "5550000001,5550000002", FcDateTime(Now).ToString, "ORNEK FIRMA", FcDateTime(DateAdd(DateInterval.Day, 1, Now)).ToString)
+        If Mid(SMSIleriTarih("YOUR_SMS_USERNAME", "YOUR_SMS_PASSWORD", mesaj.ToString, "5550000001,5550000002", FcDateTime(Now).ToString, "ORNEK FIRMA", FcDateTime(DateAdd(DateInterval.Day, 1, Now)).ToString), 1, 1) <> "$" Then
+            MsgBox("Mesajınız gönderilemedi. Lütfen daha sonra tekrar deneyiniz.", MsgBoxStyle.Information, "Uyarı")
+            Exit Sub
+        End If
         MsgBox("Mesajınız ulaşmıştır. En kısa sürede size dönüş sağlanacaktır.")
         ' Hide keeps this form and its typed values if it is shown again.
         Me.Hide()

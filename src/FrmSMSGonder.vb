@@ -13,7 +13,7 @@ Public Class FrmSMSGonder
         Dim StrValue As String = ""
 
         StrValue = myIniFile.ReadValue("sms", "sifre")
-        txtSMSSifre.Text = StrValue
+        txtSMSSifre.Text = FcSifreCoz(StrValue)
 
         StrValue = myIniFile.ReadValue("sms", "kullanici")
         txtSMSKullanici.Text = StrValue
@@ -26,7 +26,7 @@ Public Class FrmSMSGonder
         PbAnaliz()
         PbVeriAnalizi()
     End Sub
-    Public Sub FcSendMesajTag(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcTarih As String, ByVal LcOrjinator As String)
+    Public Function FcSendMesajTag(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcTarih As String, ByVal LcOrjinator As String) As String
         Dim LcChace As String = 0
         Dim LcGrupMesaj As String = ""
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
@@ -59,7 +59,8 @@ Public Class FrmSMSGonder
 
         Dim strRet As String
         strRet = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcChace)
-    End Sub
+        Return strRet
+    End Function
     Public Sub PbAnaliz()
         On Error Resume Next
         Dim xcell As Integer
@@ -158,7 +159,7 @@ Public Class FrmSMSGonder
         myIniFile = New IniFile(strPath & "\TheFile.ini")
         strValue = txtSMSKullanici.Text
 
-        strSifre = txtSMSSifre.Text
+        strSifre = FcSifrele(txtSMSSifre.Text)
 
         myIniFile.WriteValue("sms", "kullanici", strValue)
         myIniFile.WriteValue("sms", "sifre", strSifre)
@@ -197,7 +198,7 @@ Public Class FrmSMSGonder
             Exit Sub
         End If
 
-        If txtHesapAdet.Text < ListSecili.Items.Count Then
+        If Val(txtHesapAdet.Text) < ListSecili.Items.Count Then
             Dim LcAdet As Integer
             LcAdet = ListSecili.Items.Count
             MsgBox(LcAdet.ToString & " Adet Kişiye gönderebileceğiniz kontör miktarınız bulunmamaktadır. Lütfen seçili kişi sayısını azaltınız veya Kontör satın alınız.", MsgBoxStyle.Information, "Uyarı")
@@ -212,11 +213,17 @@ Public Class FrmSMSGonder
 
         LcCepTelefonlar = FcCepler()
 
+        Dim LcSonuc As String
         If Fc_TagVarmi() = False Then
-            SMSIleriTarih(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, LcCepTelefonlar, FcGonderimTarih.ToString, txtCbOrjinator.Text, FcBitisTarih.ToString)
+            LcSonuc = SMSIleriTarih(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, LcCepTelefonlar, FcGonderimTarih.ToString, txtCbOrjinator.Text, FcBitisTarih.ToString)
         Else
-            FcSendMesajTag(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, FcGonderimTarih.ToString, txtCbOrjinator.Text)
+            LcSonuc = FcSendMesajTag(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, FcGonderimTarih.ToString, txtCbOrjinator.Text)
 
+        End If
+
+        If Mid(LcSonuc, 1, 1) <> "$" Then
+            MsgBox("Mesajınızın Gönderim İşlemi Gerçekleştirilemedi. Hata Kodu : " & LcSonuc, MsgBoxStyle.Information, "Uyarı")
+            Exit Sub
         End If
 
         MsgBox("Mesajınızın Gönderim İşlemi Gerçekleştirilmiştir.", MsgBoxStyle.Information, "Uyarı")
@@ -248,7 +255,7 @@ Public Class FrmSMSGonder
     End Function
     Private Sub cmdVeriAnalizi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVeriAnalizi.Click
         If txtCepCell.Text.Length = 0 And txtCepCell2.Text.Length = 0 Then
-            PbKontorKontrol()
+            PbAnaliz()
         End If
         PbVeriAnalizi()
     End Sub
@@ -337,22 +344,32 @@ Public Class FrmSMSGonder
                 If txtOzel1Cell.Text.Length > 0 Then
                     chaceAlan = txtOzel1Cell.Text & Satir.ToString
                     ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                Else
+                    ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel2Cell.Text.Length > 0 Then
                     chaceAlan = txtOzel2Cell.Text & Satir.ToString
                     ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                Else
+                    ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel3Cell.Text.Length > 0 Then
                     chaceAlan = txtOzel3Cell.Text & Satir.ToString
                     ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                Else
+                    ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel4Cell.Text.Length > 0 Then
                     chaceAlan = txtOzel4Cell.Text & Satir.ToString
                     ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                Else
+                    ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel5Cell.Text.Length > 0 Then
                     chaceAlan = txtOzel5Cell.Text & Satir.ToString
                     ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                Else
+                    ListSecili.Items(i).SubItems.Add("")
                 End If
 
 
@@ -514,7 +531,7 @@ Public Class FrmSMSGonder
         myIniFile = New IniFile(strPath & "\TheFile.ini")
 
         strValue = txtSMSKullanici.Text
-        strSifre = txtSMSSifre.Text
+        strSifre = FcSifrele(txtSMSSifre.Text)
         myIniFile.WriteValue("sms", "kullanici", strValue)
         myIniFile.WriteValue("sms", "sifre", strSifre)
 

@@ -458,7 +458,7 @@ Partial Class FrmSmsDurumRapor
         '
         Me.txtSMSSifre.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold)
         Me.txtSMSSifre.Location = New System.Drawing.Point(143, 46)
-        Me.txtSMSSifre.Multiline = true
+        Me.txtSMSSifre.Multiline = false
         Me.txtSMSSifre.Name = "txtSMSSifre"
         Me.txtSMSSifre.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtSMSSifre.Size = New System.Drawing.Size(89, 22)

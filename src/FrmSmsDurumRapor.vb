@@ -10,6 +10,12 @@ Public Class FrmSmsDurumRapor
         Dim Basarili, TopGonderimAdet, Basarisiz, Bekleyen, Diger, ZamanAsim, Iade As Integer
         Dim lstcounter As Integer = 0
 
+        If Donus Is Nothing Then Exit Sub
+        If Donus = "53" Or Donus = "23" Then
+            MsgBox("Kullanıcı bilgileriniz hatalı. Lütfen kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
+            Exit Sub
+        End If
+
         ListSecili.View = View.Details
 
         Using reader As New System.IO.StringReader(Donus)
@@ -23,6 +29,7 @@ Public Class FrmSmsDurumRapor
                 End If
 
                 Dim thedata As String() = line.Split(New Char() {Chr(9)})
+                If thedata.Length < 12 Then Continue Do
 
                 ListSecili.Items.Add(thedata(0))
                 ListSecili.Items(lstcounter).SubItems.Add(thedata(1))
@@ -71,7 +78,7 @@ Public Class FrmSmsDurumRapor
         txtSMSKullanici.Text = sValue
 
         sValue = myIniFile.ReadValue("sms", "sifre")
-        txtSMSSifre.Text = sValue
+        txtSMSSifre.Text = FcSifreCoz(sValue)
 
         If txtSMSKullanici.Text.Length > 0 Or txtSMSSifre.Text.Length > 0 Then
             GrupSMSKullanici.Visible = False
@@ -98,7 +105,7 @@ Public Class FrmSmsDurumRapor
             Dim strUserProfile As String = System.Environment.GetEnvironmentVariable("UserProfile")
             Dim myIniFile As New IniFile(strUserProfile & "\TheFile.ini")
             Dim strKullanici As String = txtSMSKullanici.Text
-            Dim strSifre As String = txtSMSSifre.Text
+            Dim strSifre As String = FcSifrele(txtSMSSifre.Text)
             myIniFile.WriteValue("sms", "kullanici", strKullanici)
             myIniFile.WriteValue("sms", "sifre", strSifre)
             Button1.Enabled = True

@@ -74,7 +74,7 @@ Public Class FrmTopluMail
                 oSmtp.Send(oMessage)
                 MsgBox("Mail Gönderimi ve Testi Başarı İle Gerçekleştirildi.")
             Catch ex As Exception
-                MsgBox("Mail Ayarlarınızı Lütfen Kontrol Ediniz." & "Sunucuya Bağlantı Yapılamadı.", MsgBoxStyle.Information, "Uyarı")
+                MsgBox("Mail Ayarlarınızı Lütfen Kontrol Ediniz." & "Sunucuya Bağlantı Yapılamadı." & vbNewLine & ex.Message, MsgBoxStyle.Information, "Uyarı")
             End Try
         End If
 

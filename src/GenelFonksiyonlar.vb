@@ -191,6 +191,26 @@ Module GenelFonksiyonlar
         Return LcDeger.Replace(LcAdres, LcSunucu)
     End Function
 
+    ''' <summary>
+    ''' The SMS password as TheFile.ini keeps it: protected for this user of the machine (DPAPI),
+    ''' in Base64.
+    ''' </summary>
+    Public Function FcSifrele(ByVal LcSifre As String) As String
+        Return Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(LcSifre), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' The password that FcSifrele kept; a value that it did not write (a password saved in plain
+    ''' text before) comes back as it is.
+    ''' </summary>
+    Public Function FcSifreCoz(ByVal LcDeger As String) As String
+        Try
+            Return Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(LcDeger), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return LcDeger
+        End Try
+    End Function
+
     Public Function FcSMSSifre() As String
         FcSMSSifre = "YOUR_SMS_PASSWORD"
     End Function

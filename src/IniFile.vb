@@ -83,10 +83,10 @@ Public Class IniFile
     End Sub
 
     Public Function ReadValue(ByVal section As String, ByVal key As String) As String
-        ' With a 255-char buffer, longer values come back truncated. A missing key, section or
-        ' file gives "", because the default is empty.
-        Dim temp As New StringBuilder(255)
-        Dim i As Integer = GetPrivateProfileString(section, key, "", temp, 255, Path)
+        ' With a 1024-char buffer (room for a protected password), longer values come back
+        ' truncated. A missing key, section or file gives "", because the default is empty.
+        Dim temp As New StringBuilder(1024)
+        Dim i As Integer = GetPrivateProfileString(section, key, "", temp, 1024, Path)
         Return temp.ToString()
     End Function
 

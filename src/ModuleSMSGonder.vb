@@ -19,9 +19,9 @@ Module ModuleSMSGonder
         Return replyString
         Exit Function
 HataVar:
-        ' For this error the user is told to check the connection, and the function returns
-        ' Nothing because no result was assigned.
-        If Err.Number = -2146697211 Then
+        ' When the post got no answer at all (no connection), the user is told to check the
+        ' connection, and the function returns Nothing because no result was assigned.
+        If TypeOf Err.GetException() Is WebException AndAlso CType(Err.GetException(), WebException).Response Is Nothing Then
             MsgBox("Lütfen internet bağlantınızı kontrol ediniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Function
         End If
@@ -48,7 +48,7 @@ HataVar:
         FcMesajKarakterDuzelt = FcMesajKarakterDuzelt.Replace("'", " ")
     End Function
 
-    Public Sub SMSIleriTarih(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcCepTel As String, ByVal LcTarih As String, ByVal LcOrjinator As String, ByVal LcBitisTarih As String)
+    Public Function SMSIleriTarih(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcCepTel As String, ByVal LcTarih As String, ByVal LcOrjinator As String, ByVal LcBitisTarih As String) As String
         ' This runs before xmlEncode, so an apostrophe reaches the message as a space rather than
         ' &apos;.
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
@@ -57,7 +57,8 @@ HataVar:
         ' attribute, so it must not contain ' or &.
         LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & LcKullanici & "' pwd='" & LcSifre & "' org='" & LcOrjinator & "' tarih='" & LcTarih & "' bitis='" & LcBitisTarih & "'><mesaj><metin>" & xmlEncode(LcMesaj) & "</metin><nums>" & LcCepTel & "</nums></mesaj></smspack>"
         LcSonuc = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcXMLDetay) '(xml icindeki kullanıcı bilgileri)
-    End Sub
+        Return LcSonuc
+    End Function
 
     ''' <summary>
     ''' Asks for the remaining credit and returns the reply exactly as XMLPOST gives it.

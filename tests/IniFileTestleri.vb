@@ -22,9 +22,9 @@ Public Class IniFileTestleri
     <Fact>
     Public Sub EksikDosyaBolumVeAnahtar_BosVerir_UzunDegerKesilir()
         Assert.Equal("", Ayarlar.ReadValue("sms", "kullanici"))
-        Ayarlar.WriteValue("sms", "kullanici", New String("x"c, 300))
+        Ayarlar.WriteValue("sms", "kullanici", New String("x"c, 1100))
         Assert.Equal("", Ayarlar.ReadValue("sms", "sifre"))
         Assert.Equal("", Ayarlar.ReadValue("mail", "kullanici"))
-        Assert.Equal(254, Ayarlar.ReadValue("sms", "kullanici").Length)
+        Assert.Equal(1023, Ayarlar.ReadValue("sms", "kullanici").Length)
     End Sub
 End Class

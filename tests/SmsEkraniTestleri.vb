@@ -29,7 +29,7 @@ Public Class SmsEkraniTestleri
         Assert.Equal({"DENIZ BILISIM", "DENIZ"}, LcForm.txtCbOrjinator.Items.Cast(Of String)().ToArray())
         Assert.Equal("DENIZ", LcForm.txtCbOrjinator.Text)
         Assert.Equal({"C", "A", "B", "D"}, {LcForm.txtCepCell.Text, LcForm.txtAdCell.Text, LcForm.txtSoyadCell.Text, LcForm.txtOzel1Cell.Text})
-        Assert.Equal({"05321112233|Ayşe Yılmaz|Deniz Ltd", "05554445566|Mehmet Kaya|Kaya Ticaret"}, Alicilar(LcForm))
+        Assert.Equal({"05321112233|Ayşe Yılmaz|Deniz Ltd||||", "05554445566|Mehmet Kaya|Kaya Ticaret||||"}, Alicilar(LcForm))
         Assert.Equal("2. Adet Kayıt Bulunmuştur.", LcForm.txtKayitSayisi.Text)
         Assert.Empty(Application.OpenForms.OfType(Of FrmDataProgress)())
     End Sub
@@ -40,7 +40,7 @@ Public Class SmsEkraniTestleri
         LcForm.txtAdCell.Text = "D"
         LcForm.txtOzel1Cell.Text = "A"
         LcForm.cmdVeriAnalizi.PerformClick()
-        Assert.Equal({"05321112233|Deniz Ltd Yılmaz|Ayşe", "05554445566|Kaya Ticaret Kaya|Mehmet"}, Alicilar(LcForm))
+        Assert.Equal({"05321112233|Deniz Ltd Yılmaz|Ayşe||||", "05554445566|Kaya Ticaret Kaya|Mehmet||||"}, Alicilar(LcForm))
     End Sub
 
     <Fact>
@@ -58,9 +58,10 @@ Public Class SmsEkraniTestleri
     <Fact>
     Public Sub KullaniciKontrol_YanlisSifreyiUyarir_DogrusunuKaydeder()
         LcGecit = GecitBaslat()
+        Dim LcHost = ExcelAc(LcSayfa)
         Dim LcForm As FrmSMSGonder
         Using LcKutu As New MesajKutusu()
-            LcForm = SeritTikla(Of FrmSMSGonder)(ExcelAc(LcSayfa), "SMS Gönder")
+            LcForm = SeritTikla(Of FrmSMSGonder)(LcHost, "SMS Gönder")
             LcForm.txtSMSKullanici.Text = "deniz"
             LcForm.txtSMSSifre.Text = "yanlis"
             LcForm.cmdKullaniciKontrol.PerformClick()
@@ -69,9 +70,12 @@ Public Class SmsEkraniTestleri
         LcForm.txtSMSSifre.Text = "12345"
         LcForm.cmdKullaniciKontrol.PerformClick()
         Assert.Equal("10", LcForm.txtHesapAdet.Text)
-        Assert.Equal("12345", Ayarlar.ReadValue("sms", "sifre"))
+        Assert.NotEqual("12345", Ayarlar.ReadValue("sms", "sifre"))
         LcForm.txtCbOrjinator.SelectedIndex = 0
         Assert.Equal("DENIZ BILISIM", Ayarlar.ReadValue("orjinator", "orjin"))
+        Assert.NotEqual("12345", Ayarlar.ReadValue("sms", "sifre"))
+        Dim LcYeni = SeritTikla(Of FrmSMSGonder)(LcHost, "SMS Gönder")
+        Assert.Equal({"12345", "10"}, {LcYeni.txtSMSSifre.Text, LcYeni.txtHesapAdet.Text})
     End Sub
 
     <Fact>
@@ -125,6 +129,29 @@ Public Class SmsEkraniTestleri
         End Using
         Assert.Equal({"Sayin Ayşe Yılmaz, Deniz Ltd icin 05321112233", "Sayin Mehmet Kaya, Kaya Ticaret icin 05554445566"}, LcGecit.Metinler(1))
         Assert.Equal("05321112233 3" & vbLf & "05554445566 3" & vbLf, SmsPaketDurumRapor("deniz", "12345", "1"))
+
+        ' The third custom field set after an empty second: each field keeps its own place, an empty one gives "".
+        LcForm.txtOzel3Cell.Text = "A"
+        LcForm.cmdVeriAnalizi.PerformClick()
+        LcForm.txtMesaj.Text = "{OzelAlan3}/{OzelAlan2}/{OzelAlan1}"
+        Using LcKutu As New MesajKutusu(DialogResult.Yes)
+            LcForm.CmdSmsGonder.PerformClick()
+        End Using
+        Assert.Equal({"Ayşe//Deniz Ltd", "Mehmet//Kaya Ticaret"}, LcGecit.Metinler(2))
+    End Sub
+
+    <Fact>
+    Public Sub Gonder_GecitReddederse_BasariDenmez()
+        Dim LcForm = EkranAc()
+        Using LcKutu As New MesajKutusu(DialogResult.Yes, DialogResult.OK, DialogResult.Yes)
+            LcForm.txtMesaj.Text = New String("a"c, 900)
+            LcForm.CmdSmsGonder.PerformClick()
+            LcForm.txtMesaj.Text = "{isim} " & New String("a"c, 900)
+            LcForm.CmdSmsGonder.PerformClick()
+            Dim LcHata = "Mesajınızın Gönderim İşlemi Gerçekleştirilemedi. Hata Kodu : 25"
+            Assert.Equal({LcHata, LcHata}, LcKutu.Mesajlar.Where(Function(m, i) i Mod 2 = 1))
+        End Using
+        Assert.Equal("$10.0", KonturSayisi("deniz", "12345"))
     End Sub
 
     <Fact>
@@ -164,12 +191,12 @@ Public Class SmsEkraniTestleri
         Dim LcForm = EkranAc(satirlar:={"MÜŞTERİ LİSTESİ", "ADSOYAD,FİRMA,NOT,İŞ", "Ayşe Yılmaz,Deniz,FİRMA ziyareti,0505 111 22 33", "Mehmet Kaya,Kaya,,0532 444 55 66",
                                        "Ali Çelik,Çelik,,0212 555 66 77"})
         Assert.Equal({"D", "A", "B"}, {LcForm.txtCepCell.Text, LcForm.txtAdCell.Text, LcForm.txtOzel1Cell.Text})
-        Assert.Equal({"05051112233|Ayşe Yılmaz|Deniz", "05324445566|Mehmet Kaya|Kaya", "02125556677|Ali Çelik|Çelik"}, Alicilar(LcForm))
+        Assert.Equal({"05051112233|Ayşe Yılmaz|Deniz||||", "05324445566|Mehmet Kaya|Kaya||||", "02125556677|Ali Çelik|Çelik||||"}, Alicilar(LcForm))
 
         LcForm.txtSatirCell.Text = "3"
         LcForm.txtCepCell2.Text = "D"
         LcForm.cmdVeriAnalizi.PerformClick()
-        Assert.Equal({"05324445566;05324445566|Mehmet Kaya|Kaya", "02125556677;02125556677|Ali Çelik|Çelik"}, Alicilar(LcForm))
+        Assert.Equal({"05324445566;05324445566|Mehmet Kaya|Kaya||||", "02125556677;02125556677|Ali Çelik|Çelik||||"}, Alicilar(LcForm))
         Assert.Equal("05324445566,05324445566,02125556677,02125556677,", LcForm.FcCepler())
     End Sub
 

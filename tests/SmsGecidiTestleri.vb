@@ -36,4 +36,13 @@ Public Class SmsGecidiTestleri
         Assert.Equal("5321112233 4" & vbLf, SmsPaketDurumRapor("deniz", "12345", "1"))
     End Sub
 
+    <Fact>
+    Public Sub BaglantiYoksa_BaglantiUyarisi_SonucYok()
+        Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & BosPort().ToString() & "/smsgw-ws/")
+        Using LcKutu As New MesajKutusu()
+            Assert.Null(KonturSayisi("deniz", "12345"))
+            Assert.Equal({"Lütfen internet bağlantınızı kontrol ediniz."}, LcKutu.Mesajlar)
+        End Using
+    End Sub
+
 End Class

@@ -24,7 +24,10 @@ Public Class SmsRaporTestleri
 
     <Fact>
     Public Sub KonturAlim_KullaniciKontrol_BosYanlisVeDogruBilgi()
-        Dim LcForm = SeritTikla(Of FrmKonturAlim)(ExcelAc("ADI"), "Sms Satın Al")
+        Dim LcHost = ExcelAc("ADI")
+        Dim LcForm = SeritTikla(Of FrmKonturAlim)(LcHost, "Sms Satın Al")
+        Assert.Equal("", LcForm.txtHesapAdet.Text)
+        Assert.False(LcForm.txtSMSSifre.Multiline)
         Using LcKutu As New MesajKutusu()
             LcForm.cmdKullaniciKontrol.PerformClick()
             LcForm.txtSMSKullanici.Text = "deniz"
@@ -36,12 +39,15 @@ Public Class SmsRaporTestleri
         LcForm.txtSMSSifre.Text = "12345"
         LcForm.cmdKullaniciKontrol.PerformClick()
         Assert.Equal("10", LcForm.txtHesapAdet.Text)
-        Assert.Equal("12345", Ayarlar.ReadValue("sms", "sifre"))
+        Assert.NotEqual("12345", Ayarlar.ReadValue("sms", "sifre"))
+        Assert.Equal("12345", SeritTikla(Of FrmKonturAlim)(LcHost, "Sms Satın Al").txtSMSSifre.Text)
     End Sub
 
     <Fact>
     Public Sub DurumRaporu_GirisGrubu_BosYanlisVeDogruBilgi()
-        Dim LcForm = SeritTikla(Of FrmSmsDurumRapor)(ExcelAc("ADI"), " Durum Raporu")
+        Dim LcHost = ExcelAc("ADI")
+        Dim LcForm = SeritTikla(Of FrmSmsDurumRapor)(LcHost, " Durum Raporu")
+        Assert.False(LcForm.txtSMSSifre.Multiline)
         Assert.True(LcForm.GrupSMSKullanici.Visible)
         Assert.False(LcForm.Button1.Enabled)
         Using LcKutu As New MesajKutusu()
@@ -56,6 +62,8 @@ Public Class SmsRaporTestleri
         Assert.False(LcForm.GrupSMSKullanici.Visible)
         Assert.True(LcForm.Button1.Enabled)
         Assert.Equal("deniz", Ayarlar.ReadValue("sms", "kullanici"))
+        Assert.NotEqual("12345", Ayarlar.ReadValue("sms", "sifre"))
+        Assert.Equal("12345", SeritTikla(Of FrmSmsDurumRapor)(LcHost, " Durum Raporu").txtSMSSifre.Text)
     End Sub
 
     <Fact>
@@ -97,13 +105,16 @@ Public Class SmsRaporTestleri
         Dim LcHost = ExcelAc("ADI")
         Dim LcForm = SeritTikla(Of FrmSmsDurumRapor)(LcHost, " Durum Raporu")
         Using LcKutu As New MesajKutusu()
+            LcForm.txtSMSSifre.Text = "yanlis"
+            LcForm.Button1.PerformClick()
+            LcForm.txtSMSSifre.Text = "12345"
             LcForm.cmdSmsExcel.PerformClick()
             LcForm.cmdSmsDetayExcel.PerformClick()
             SMSIleriTarih("deniz", "12345", "Merhaba", "5321112233", FcDateTime(Now), "DENIZ", FcDateTime(Now))
             LcForm.KrBitTarih.Value = Now.AddHours(1)
             LcForm.Button1.PerformClick()
             LcForm.cmdSmsDetayExcel.PerformClick()
-            Assert.Equal({"Excel'e aktarılacak SMS Durum Kaydı Bulunamadı.", "Lütfen ilk önce durum rapor bilgisini getirin.", "Lütfen bir paket seçimi yapınız"}, LcKutu.Mesajlar)
+            Assert.Equal({"Kullanıcı bilgileriniz hatalı. Lütfen kontrol ediniz.", "Excel'e aktarılacak SMS Durum Kaydı Bulunamadı.", "Lütfen ilk önce durum rapor bilgisini getirin.", "Lütfen bir paket seçimi yapınız"}, LcKutu.Mesajlar)
         End Using
         Assert.Equal(1, LcHost.Uygulama.ActiveWorkbook.Sheets.Count)
     End Sub
@@ -111,14 +122,20 @@ Public Class SmsRaporTestleri
     <Fact>
     Public Sub Basvuru_AdVeTelefonGerekir_DoluFormSmsGonderir()
         Dim LcForm = SeritTikla(Of FrmSMSBasvuru)(ExcelAc("ADI"), "Sms ve eMail Talep Formu")
+        Dim LcGecitAdresi = Ayarlar.ReadValue("sunucu", "sms")
         Using LcKutu As New MesajKutusu()
             LcForm.cmdBasvuru.PerformClick()
             LcForm.txtAd.Text = "Ayşe Yılmaz"
             LcForm.cmdBasvuru.PerformClick()
             LcForm.txtcep.Text = "0532 111 22 33"
             LcForm.txtkurum.Text = "Deniz Ltd"
+            Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & BosPort().ToString() & "/smsgw-ws/")
             LcForm.cmdBasvuru.PerformClick()
-            Assert.Equal({"Lütfen adınızı giriniz.", "Lütfen Cep veya Telefon bilgilerinizi giriniz.", "Mesajınız ulaşmıştır. En kısa sürede size dönüş sağlanacaktır."}, LcKutu.Mesajlar)
+            Assert.True(LcForm.Visible)
+            Ayarlar.WriteValue("sunucu", "sms", LcGecitAdresi)
+            LcForm.cmdBasvuru.PerformClick()
+            Assert.Equal({"Lütfen adınızı giriniz.", "Lütfen Cep veya Telefon bilgilerinizi giriniz.", "Lütfen internet bağlantınızı kontrol ediniz.",
+                          "Mesajınız gönderilemedi. Lütfen daha sonra tekrar deneyiniz.", "Mesajınız ulaşmıştır. En kısa sürede size dönüş sağlanacaktır."}, LcKutu.Mesajlar)
         End Using
         Assert.False(LcForm.Visible)
         Assert.Equal({"SMS BASVURU : Ayse Yilmaz ,Deniz Ltd, 0532 111 22 33 , ,", "SMS BASVURU : Ayse Yilmaz ,Deniz Ltd, 0532 111 22 33 , ,"}, LcGecit.Metinler(1))
