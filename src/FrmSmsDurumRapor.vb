@@ -192,6 +192,7 @@ Public Class FrmSmsDurumRapor
             Exit Sub
         End If
         Dim Donus As String = ModuleSMSGonder.SmsPaketDurumRapor(txtSMSKullanici.Text, txtSMSSifre.Text, sayac.ToString)
+        If Donus Is Nothing Then Exit Sub
 
         If Donus = "53" Or Donus = "23" Then
             MsgBox("Kullanıcı bilgileriniz hatalı veya bağlantı sorunu .Lütfen kontrol ediniz.", MsgBoxStyle.Information, "Uyarı:" & Donus.ToString)

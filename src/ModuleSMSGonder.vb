@@ -53,9 +53,8 @@ HataVar:
         ' &apos;.
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
         Dim LcXMLDetay, LcSonuc As String
-        ' Only the message text is escaped. Every other value goes raw into a single-quoted
-        ' attribute, so it must not contain ' or &.
-        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & LcKullanici & "' pwd='" & LcSifre & "' org='" & LcOrjinator & "' tarih='" & LcTarih & "' bitis='" & LcBitisTarih & "'><mesaj><metin>" & xmlEncode(LcMesaj) & "</metin><nums>" & LcCepTel & "</nums></mesaj></smspack>"
+        ' The message, user, password and originator are escaped; dates and numbers go as they are.
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' org='" & xmlEncode(LcOrjinator) & "' tarih='" & LcTarih & "' bitis='" & LcBitisTarih & "'><mesaj><metin>" & xmlEncode(LcMesaj) & "</metin><nums>" & LcCepTel & "</nums></mesaj></smspack>"
         LcSonuc = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcXMLDetay) '(xml icindeki kullanıcı bilgileri)
         Return LcSonuc
     End Function
@@ -65,13 +64,13 @@ HataVar:
     ''' </summary>
     Public Function KonturSayisi(ByVal LcKullanici As String, LcSifre As String) As String
         Dim LcXMLDetay As String
-        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smskredi ka='" & LcKullanici & "' pwd='" & LcSifre & "' />"
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smskredi ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' />"
         KonturSayisi = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtcrdtex", LcXMLDetay) '(xml icindeki kullanıcı bilgileri)
     End Function
 
     Public Function Orjinatorler(ByVal LcKullanici As String, LcSifre As String) As String
         Dim LcXMLDetay As String
-        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smsorig ka='" & LcKullanici & "' pwd='" & LcSifre & "' />"
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smsorig ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' />"
         Orjinatorler = XMLPOST(" https://smsgw.mutlucell.com/smsgw-ws/gtorgex", LcXMLDetay)
     End Function
 
@@ -80,13 +79,13 @@ HataVar:
     ''' </summary>
     Public Function SmsDurumRaporu(ByVal LcKullanici As String, LcSifre As String, LcBasTarih As String, LcBitTarih As String) As String
         Dim LcXMLDetay As String
-        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><gonrapor ka='" & LcKullanici & "' pwd='" & LcSifre & "' tarih='" & LcBasTarih & "' bitis='" & LcBitTarih & "' />"
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><gonrapor ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' tarih='" & LcBasTarih & "' bitis='" & LcBitTarih & "' />"
         SmsDurumRaporu = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtsummaryex", LcXMLDetay)
     End Function
 
     Public Function SmsPaketDurumRapor(ByVal LcKullanici As String, LcSifre As String, LcPaketId As String) As String
         Dim LcXMLDetay As String
-        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smsrapor ka='" & LcKullanici & "' pwd='" & LcSifre & "' id='" & LcPaketId & "' />"
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smsrapor ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' id='" & LcPaketId & "' />"
         SmsPaketDurumRapor = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtblkrprtex", LcXMLDetay)
     End Function
 

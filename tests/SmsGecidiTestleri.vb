@@ -26,6 +26,7 @@ Public Class SmsGecidiTestleri
     <Fact>
     Public Sub YanlisSifre_23_IleriTarihliPaketBekler_KrediYetmezseGonderilmez()
         Assert.Equal("23", KonturSayisi("deniz", "yanlis"))
+        Assert.Equal("23", KonturSayisi("deniz", "yan'lis&"))
         Assert.Equal("23", SmsDurumRaporu("kimse", "12345", FcDateTime(Now), FcDateTime(Now)))
 
         SMSIleriTarih("deniz", "12345", "Yarın görüşelim", "5321112233", FcDateTime(Now.AddDays(2)), "DENIZ", FcDateTime(Now.AddDays(3)))

@@ -97,6 +97,14 @@ Public Class SmsRaporTestleri
         Assert.Equal({"CEP TELEFONU", "GÖNDERİM DURUMU", "PAKET ID"}, Hucreler(LcHost, "ABC", 1))
         Assert.Equal({"5321112233", "BASARILI", "1"}, Hucreler(LcHost, "ABC", 2))
         Assert.Equal({"12345", "BASARISIZ", "1"}, Hucreler(LcHost, "ABC", 3))
+
+        ' No answer from the gateway: no sheet and no success message.
+        Ayarlar.WriteValue("sunucu", "sms", "http://127.0.0.1:" & BosPort().ToString() & "/smsgw-ws/")
+        Using LcKutu As New MesajKutusu()
+            LcForm.cmdSmsDetayExcel.PerformClick()
+            Assert.Equal({"Lütfen internet bağlantınızı kontrol ediniz."}, LcKutu.Mesajlar)
+        End Using
+        Assert.Equal(3, LcHost.Uygulama.ActiveWorkbook.Sheets.Count)
     End Sub
 
     <Fact>
