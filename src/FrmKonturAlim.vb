@@ -1,4 +1,3 @@
-Imports System.Math
 Public Class FrmKonturAlim
 
     Public LcKullaniciKod As String = 0

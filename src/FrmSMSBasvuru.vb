@@ -17,7 +17,7 @@ Public Class FrmSMSBasvuru
         mesaj = "SMS BAŞVURU : " + txtAd.Text + " ," + txtkurum.Text + ", " + txtcep.Text + " ," + txtemail.Text + " ," + txtbaslik.Text
 
         ' The last date is one day after Now.
-        If Mid(SMSIleriTarih("YOUR_SMS_USERNAME", "YOUR_SMS_PASSWORD", mesaj.ToString, "5550000001,5550000002", FcDateTime(Now).ToString, "ORNEK FIRMA", FcDateTime(DateAdd(DateInterval.Day, 1, Now)).ToString), 1, 1) <> "$" Then
+        If Mid(SMSIleriTarih("YOUR_SMS_USERNAME", "YOUR_SMS_PASSWORD", mesaj, "5550000001,5550000002", FcDateTime(Now), "ORNEK FIRMA", FcDateTime(DateAdd(DateInterval.Day, 1, Now))), 1, 1) <> "$" Then
             MsgBox("Mesajınız gönderilemedi. Lütfen daha sonra tekrar deneyiniz.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If

@@ -2,7 +2,7 @@ Public Class FrmSMSGonder
 
     Private Sub FrmSMSGonder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
-        txtHemen.Checked() = True
+        txtHemen.Checked = True
         txtMesajTarih.Value = Now()
         txtSonMesajTarih.Value = DateAdd(DateInterval.Day, 1, Now)
 
@@ -27,14 +27,13 @@ Public Class FrmSMSGonder
         PbVeriAnalizi()
     End Sub
     Public Function FcSendMesajTag(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcTarih As String, ByVal LcOrjinator As String) As String
-        Dim LcChace As String = 0
+        Dim LcChace As String
         Dim LcGrupMesaj As String = ""
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
         LcChace = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & System.Security.SecurityElement.Escape(LcKullanici) & "' pwd='" & System.Security.SecurityElement.Escape(LcSifre) & "' org='" & System.Security.SecurityElement.Escape(LcOrjinator) & "' tarih='" & System.Security.SecurityElement.Escape(LcTarih) & "'>"
         For i As Integer = 0 To ListSecili.Items.Count - 1
             If ListSecili.Items(i).Checked Then
-                Dim xMesaj As String = ""
-                xMesaj = LcMesaj
+                Dim xMesaj As String = LcMesaj
 
                 '{CepTelefon}Alan
                 If InStr(xMesaj, "{CepTelefon}") > 0 Then xMesaj = Replace(xMesaj, "{CepTelefon}", ListSecili.Items(i).SubItems(1).Text)
@@ -57,9 +56,7 @@ Public Class FrmSMSGonder
         Next
         LcChace &= LcGrupMesaj & "</smspack>"
 
-        Dim strRet As String
-        strRet = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcChace)
-        Return strRet
+        Return XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcChace)
     End Function
     Public Sub PbAnaliz()
         On Error Resume Next
@@ -70,9 +67,6 @@ Public Class FrmSMSGonder
         Dim LcSheet As Microsoft.Office.Interop.Excel.Worksheet
         LcSheet = Globals.ThisAddIn.Application.ActiveSheet
 
-        xcell = 0
-        ycell = 0
-        xAlan = 0
         Dim LcKontrol As New ExcelKontrol
         For ycell = 1 To 5
             For xcell = 1 To 52
@@ -108,12 +102,12 @@ Public Class FrmSMSGonder
         txtKontorSayisi.Text = Math.Round(Len(txtMesaj.Text) / 160 + 0.4955555, 0).ToString & ".Adet SMS"
     End Sub
     Public Function Fc_KullaniciKontrol() As Boolean
-        If txtSMSKullanici.Text = "" Or txtSMSKullanici.Text = "" Then
+        If txtSMSKullanici.Text = "" Then
             MsgBox("Lütfen sms kullanıcı adını giriniz.", MsgBoxStyle.Information, "Uyarı")
             txtSMSKullanici.Focus()
             Return False
         End If
-        If txtSMSSifre.Text = "" Or txtSMSSifre.Text = "" Then
+        If txtSMSSifre.Text = "" Then
             MsgBox("Lütfen sms şifresini giriniz.", MsgBoxStyle.Information, "Uyarı")
             txtSMSSifre.Focus()
             Return False
@@ -199,14 +193,10 @@ Public Class FrmSMSGonder
         End If
 
         If Val(txtHesapAdet.Text) < ListSecili.Items.Count Then
-            Dim LcAdet As Integer
-            LcAdet = ListSecili.Items.Count
-            MsgBox(LcAdet.ToString & " Adet Kişiye gönderebileceğiniz kontör miktarınız bulunmamaktadır. Lütfen seçili kişi sayısını azaltınız veya Kontör satın alınız.", MsgBoxStyle.Information, "Uyarı")
+            MsgBox(ListSecili.Items.Count.ToString & " Adet Kişiye gönderebileceğiniz kontör miktarınız bulunmamaktadır. Lütfen seçili kişi sayısını azaltınız veya Kontör satın alınız.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
-        Dim LcAdet2 As Integer
-        LcAdet2 = ListSecili.CheckedItems.Count
-        If MsgBox(LcAdet2.ToString & " Adet seçili cep telefonu kaydı bulunmaktadır." & vbCrLf & "Mesajı Göndermek İstediğinize Emin misiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+        If MsgBox(ListSecili.CheckedItems.Count.ToString & " Adet seçili cep telefonu kaydı bulunmaktadır." & vbCrLf & "Mesajı Göndermek İstediğinize Emin misiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
             Exit Sub
 
         End If
@@ -215,9 +205,9 @@ Public Class FrmSMSGonder
 
         Dim LcSonuc As String
         If Fc_TagVarmi() = False Then
-            LcSonuc = SMSIleriTarih(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, LcCepTelefonlar, FcGonderimTarih.ToString, txtCbOrjinator.Text, FcBitisTarih.ToString)
+            LcSonuc = SMSIleriTarih(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, LcCepTelefonlar, FcGonderimTarih, txtCbOrjinator.Text, FcBitisTarih)
         Else
-            LcSonuc = FcSendMesajTag(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, FcGonderimTarih.ToString, txtCbOrjinator.Text)
+            LcSonuc = FcSendMesajTag(txtSMSKullanici.Text, txtSMSSifre.Text, txtMesaj.Text, FcGonderimTarih, txtCbOrjinator.Text)
 
         End If
 
@@ -229,18 +219,13 @@ Public Class FrmSMSGonder
         MsgBox("Mesajınızın Gönderim İşlemi Gerçekleştirilmiştir.", MsgBoxStyle.Information, "Uyarı")
     End Sub
     Public Function FcGonderimTarih() As String
-        Dim LcGonderimTarih As String = 0
-        LcGonderimTarih = Format(txtMesajTarih.Value, "yyyy").ToString & "-" & Format(txtMesajTarih.Value, "MM").ToString & "-" & Format(txtMesajTarih.Value, "dd").ToString & " " & Format(txtMesajTarih.Value, "HH:mm:00").ToString
-        Return LcGonderimTarih
+        Return Format(txtMesajTarih.Value, "yyyy") & "-" & Format(txtMesajTarih.Value, "MM") & "-" & Format(txtMesajTarih.Value, "dd") & " " & Format(txtMesajTarih.Value, "HH:mm:00")
     End Function
     Public Function FcBitisTarih() As String
-        Dim LcBitisTarih As String = 0
-        LcBitisTarih = Format(txtSonMesajTarih.Value, "yyyy").ToString & "-" & Format(txtSonMesajTarih.Value, "MM").ToString & "-" & Format(txtSonMesajTarih.Value, "dd").ToString & " " & Format(txtSonMesajTarih.Value, "HH:mm:00").ToString
-        Return LcBitisTarih
+        Return Format(txtSonMesajTarih.Value, "yyyy") & "-" & Format(txtSonMesajTarih.Value, "MM") & "-" & Format(txtSonMesajTarih.Value, "dd") & " " & Format(txtSonMesajTarih.Value, "HH:mm:00")
     End Function
     Public Function Fc_TagVarmi() As Boolean
-        Dim LcTagSayisi As Integer = 0
-        LcTagSayisi = InStr(txtMesaj.Text, "{CepTelefon}") + InStr(txtMesaj.Text, "{isim}") + InStr(txtMesaj.Text, "{OzelAlan1}") + InStr(txtMesaj.Text, "{OzelAlan2}") + InStr(txtMesaj.Text, "{OzelAlan3}") + InStr(txtMesaj.Text, "{OzelAlan4}") + InStr(txtMesaj.Text, "{OzelAlan5}")
+        Dim LcTagSayisi As Integer = InStr(txtMesaj.Text, "{CepTelefon}") + InStr(txtMesaj.Text, "{isim}") + InStr(txtMesaj.Text, "{OzelAlan1}") + InStr(txtMesaj.Text, "{OzelAlan2}") + InStr(txtMesaj.Text, "{OzelAlan3}") + InStr(txtMesaj.Text, "{OzelAlan4}") + InStr(txtMesaj.Text, "{OzelAlan5}")
         If LcTagSayisi > 0 Then Return True
         Return False
     End Function
@@ -276,7 +261,6 @@ Public Class FrmSMSGonder
         If txtSatirCell.Text = "" Or txtSatirCell.Text = "0" Then txtSatirCell.Text = 0
         Satir = 1 + CInt(txtSatirCell.Text)
         Sayac = LcSheet.UsedRange.Rows.Count - 1
-        chaceAlan = 0
         If Sayac = 0 Then Exit Sub
         If txtCepCell.Text = "" Then
             MsgBox("Lütfen cep telefonunun bulunduğu Alan Başlığını belirleyiniz.", MsgBoxStyle.Information, "Uyarı")
@@ -284,11 +268,6 @@ Public Class FrmSMSGonder
             Exit Sub
         End If
         ListSecili.Items.Clear()
-        i = 0
-        strGsm2 = 0
-        strGsm1 = 0
-        strAd = 0
-        strSoyad = 0
 
         IFrmDataProgress = New FrmDataProgress
         IFrmDataProgress.Show()
@@ -316,13 +295,13 @@ Public Class FrmSMSGonder
                 If txtCepCell2.Text.Length > 0 Then
                     chaceAlan = txtCepCell2.Text & Satir.ToString
                     If LcSheet.Range(chaceAlan).Value.ToString.Length >= 10 Then strGsm2 = FcKarakterDuzelt(LcSheet.Range(chaceAlan).Text)
-                    If strGsm2.Length >= 10 Then strGsm1 = strGsm1.ToString & ";" & strGsm2.ToString
+                    If strGsm2.Length >= 10 Then strGsm1 = strGsm1 & ";" & strGsm2
                 End If
-                If strGsm1.ToString.Length < 10 Then Continue For
+                If strGsm1.Length < 10 Then Continue For
 
                 ListSecili.Items.Add(i.ToString)
-                If strGsm1.ToString.Length >= 10 Then
-                    ListSecili.Items(i).SubItems.Add(strGsm1.ToString)
+                If strGsm1.Length >= 10 Then
+                    ListSecili.Items(i).SubItems.Add(strGsm1)
                 Else
                     Continue For
                 End If

@@ -3,8 +3,7 @@ Imports System.Data.SqlClient
 Public Class FrmSablonlar
     Public LcOpenArg As String
     Private Sub WB_DocumentCompleted(sender As Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WB.DocumentCompleted
-        Dim LcHedef As String = WB.Document.ActiveElement.InnerText
-        LcHedef = WB.Document.ActiveElement.GetAttribute("href")
+        Dim LcHedef As String = WB.Document.ActiveElement.GetAttribute("href")
         PbSecili(LcHedef)
 
     End Sub
@@ -17,7 +16,7 @@ Public Class FrmSablonlar
     Sub PbSecili(ByVal LcHedef As String)
 
         Dim LcBul As Integer = LcHedef.IndexOf("#")
-        Dim LcDeger As String = Mid(LcHedef, LcBul + 2, 100).ToString
+        Dim LcDeger As String = Mid(LcHedef, LcBul + 2, 100)
         PbHtmlGetir(LcDeger)
 
     End Sub
@@ -43,7 +42,7 @@ Public Class FrmSablonlar
         ' Only the first match is used. With no match, the editor and TextBox1 keep their previous
         ' content.
         If table2.Rows.Count > 0 Then
-            WinFormHtmlEditor1.BodyHtml() = table2.Rows(0).Item("HtmlTemp")
+            WinFormHtmlEditor1.BodyHtml = table2.Rows(0).Item("HtmlTemp")
             ' The hidden TextBox1 holds the template as loaded, and the Outlook button reads it
             ' from there.
             TextBox1.Text = table2.Rows(0).Item("HtmlTemp")
@@ -104,9 +103,8 @@ Hata:
             Dim olMail As Object
             ' 0 is the Outlook mail item type.
             olMail = olApp.CreateItem(0)
-            olMail.HTMLBody = True
             ' This sends the template as loaded, not later edits made in the editor.
-            olMail.htmlbody = TextBox1.Text
+            olMail.HTMLBody = TextBox1.Text
             olMail.Display(True)
         End If
 

@@ -6,7 +6,7 @@ Public Class FrmSmsDurumRapor
         ListSecili.Items.Clear()
 
         Dim line As String
-        Dim Donus As String = ModuleSMSGonder.SmsDurumRaporu(txtSMSKullanici.Text, txtSMSSifre.Text, GenelFonksiyonlar.FcDateTime(KrBasTarih.Value).ToString, GenelFonksiyonlar.FcDateTime(KrBitTarih.Value).ToString)
+        Dim Donus As String = ModuleSMSGonder.SmsDurumRaporu(txtSMSKullanici.Text, txtSMSSifre.Text, GenelFonksiyonlar.FcDateTime(KrBasTarih.Value), GenelFonksiyonlar.FcDateTime(KrBitTarih.Value))
         Dim Basarili, TopGonderimAdet, Basarisiz, Bekleyen, Diger, ZamanAsim, Iade As Integer
         Dim lstcounter As Integer = 0
 
@@ -20,9 +20,8 @@ Public Class FrmSmsDurumRapor
 
         Using reader As New System.IO.StringReader(Donus)
 
-            Dim strString As New System.IO.StringReader(Donus)
             Do
-                line = strString.ReadLine
+                line = reader.ReadLine
 
                 If line Is Nothing Then
                     Exit Do
@@ -33,11 +32,11 @@ Public Class FrmSmsDurumRapor
 
                 ListSecili.Items.Add(thedata(0))
                 ListSecili.Items(lstcounter).SubItems.Add(thedata(1))
-                ListSecili.Items(lstcounter).SubItems.Add(FcSMSDurum(thedata(2).ToString))
+                ListSecili.Items(lstcounter).SubItems.Add(FcSMSDurum(thedata(2)))
                 ListSecili.Items(lstcounter).SubItems.Add(thedata(3))
                 ListSecili.Items(lstcounter).SubItems.Add(thedata(4))
                 ListSecili.Items(lstcounter).SubItems.Add(thedata(5))
-                TopGonderimAdet += CInt(thedata(5).ToString)
+                TopGonderimAdet += CInt(thedata(5))
                 ListSecili.Items(lstcounter).SubItems.Add(IIf(thedata(6) = "0", "", thedata(6)))
                 Basarili += CInt(thedata(6))
                 ListSecili.Items(lstcounter).SubItems.Add(IIf(thedata(7) = "0", "", thedata(7)))
@@ -195,7 +194,7 @@ Public Class FrmSmsDurumRapor
         If Donus Is Nothing Then Exit Sub
 
         If Donus = "53" Or Donus = "23" Then
-            MsgBox("Kullanıcı bilgileriniz hatalı veya bağlantı sorunu .Lütfen kontrol ediniz.", MsgBoxStyle.Information, "Uyarı:" & Donus.ToString)
+            MsgBox("Kullanıcı bilgileriniz hatalı veya bağlantı sorunu .Lütfen kontrol ediniz.", MsgBoxStyle.Information, "Uyarı:" & Donus)
             Exit Sub
         End If
 
@@ -209,9 +208,8 @@ Public Class FrmSmsDurumRapor
         ws.Range("C1").Value = "PAKET ID"
         Using reader As New System.IO.StringReader(Donus)
 
-            Dim strString As New System.IO.StringReader(Donus)
             Do
-                myString = strString.ReadLine
+                myString = reader.ReadLine
 
                 If myString Is Nothing Then
                     Exit Do

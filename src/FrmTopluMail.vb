@@ -59,7 +59,6 @@ Public Class FrmTopluMail
                 oSmtp.Host = txtSMTPSunucu.Text
                 oSmtp.EnableSsl = txtSSL.Checked
                 '//************** SMTP Bitti **************
-                oMessage = New System.Net.Mail.MailMessage
 
                 '//************** Mesaj Ayarlari *************
                 oMessage.From = New MailAddress(txtMailAdres.Text)

@@ -8,16 +8,14 @@ Module GenelFonksiyonlar
     ''' 09:07:45 is written as "09:07:00".
     ''' </summary>
     Public Function FcDateTime(LcTarih As Date) As String
-        FcDateTime = 0
-        FcDateTime = Format(LcTarih, "yyyy").ToString + "-" + Format(LcTarih, "MM").ToString + "-" + Format(LcTarih, "dd").ToString + " " + Format(LcTarih, "HH:mm:00").ToString
+        FcDateTime = Format(LcTarih, "yyyy") + "-" + Format(LcTarih, "MM") + "-" + Format(LcTarih, "dd") + " " + Format(LcTarih, "HH:mm:00")
     End Function
 
     ''' <summary>
     ''' Same date layout as FcDateTime but without the time part, e.g. "yyyy-MM-dd".
     ''' </summary>
     Public Function FcDate(LcTarih As Date) As String
-        FcDate = 0
-        FcDate = Format(LcTarih, "yyyy").ToString + "-" + Format(LcTarih, "MM").ToString + "-" + Format(LcTarih, "dd").ToString
+        FcDate = Format(LcTarih, "yyyy") + "-" + Format(LcTarih, "MM") + "-" + Format(LcTarih, "dd")
     End Function
 
     ''' <summary>

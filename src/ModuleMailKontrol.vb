@@ -7,7 +7,6 @@ Module ModuleMailKontrol
     Public LcHtmlVeri As String
 
     Public Function FcMailDogrula(ByVal email As String) As Boolean
-        Dim Inputstring As String = email
         Dim regexpr As String = "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)+(?:[A-Z]{2}|com|org|net|gov|mil|biz|info|mobi|name|aero|jobs|museum)\b)\Z"
 
         Dim rgx As Regex
@@ -17,7 +16,7 @@ Module ModuleMailKontrol
             rgx = New Regex(regexpr, options)
             ' A null address throws ArgumentNullException, which the Catch below handles, so the
             ' function returns False.
-            Return rgx.IsMatch(Inputstring)
+            Return rgx.IsMatch(email)
         Catch e As ArgumentException
         End Try
     End Function

@@ -8,16 +8,13 @@ Module ModuleSMSGonder
     ''' </summary>
     Public Function XMLPOST(ByVal PostAddress As String, ByVal xmlData As String) As String
         Dim reply As Byte()
-        Dim replyString As String
         'https://smsgw.mutlucell.com/smsgw-ws/sndblkex
         On Error GoTo HataVar
         PostAddress = FcSunucuAyari(PostAddress, "https://smsgw.mutlucell.com/smsgw-ws/", "sms")
         Dim myWebClient As New WebClient()
         Dim myXML As Byte() = Encoding.UTF8.GetBytes(xmlData)
         reply = myWebClient.UploadData(PostAddress, "POST", myXML)
-        replyString = Encoding.UTF8.GetString(reply)
-        Return replyString
-        Exit Function
+        Return Encoding.UTF8.GetString(reply)
 HataVar:
         ' When the post got no answer at all (no connection), the user is told to check the
         ' connection, and the function returns Nothing because no result was assigned.
@@ -52,11 +49,10 @@ HataVar:
         ' This runs before xmlEncode, so an apostrophe reaches the message as a space rather than
         ' &apos;.
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
-        Dim LcXMLDetay, LcSonuc As String
+        Dim LcXMLDetay As String
         ' The message, user, password and originator are escaped; dates and numbers go as they are.
         LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' org='" & xmlEncode(LcOrjinator) & "' tarih='" & LcTarih & "' bitis='" & LcBitisTarih & "'><mesaj><metin>" & xmlEncode(LcMesaj) & "</metin><nums>" & LcCepTel & "</nums></mesaj></smspack>"
-        LcSonuc = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcXMLDetay) '(xml icindeki kullanıcı bilgileri)
-        Return LcSonuc
+        Return XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcXMLDetay) '(xml icindeki kullanıcı bilgileri)
     End Function
 
     ''' <summary>
@@ -71,7 +67,7 @@ HataVar:
     Public Function Orjinatorler(ByVal LcKullanici As String, LcSifre As String) As String
         Dim LcXMLDetay As String
         LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smsorig ka='" & xmlEncode(LcKullanici) & "' pwd='" & xmlEncode(LcSifre) & "' />"
-        Orjinatorler = XMLPOST(" https://smsgw.mutlucell.com/smsgw-ws/gtorgex", LcXMLDetay)
+        Orjinatorler = XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/gtorgex", LcXMLDetay)
     End Function
 
     ''' <summary>
