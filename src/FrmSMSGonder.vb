@@ -127,7 +127,7 @@ Public Class FrmSMSGonder
 
         txtCbOrjinator.Items.Clear()
         For u = 1 To Len(LcOrjinatorler)
-            If Asc(Mid(LcOrjinatorler, u, 1)) <> 9 Then
+            If Mid(LcOrjinatorler, u, 1) <> vbTab Then
                 strList = strList & Mid(LcOrjinatorler, u, 1)
             Else
                 txtCbOrjinator.Items.Add(strList)

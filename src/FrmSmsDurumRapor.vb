@@ -27,7 +27,7 @@ Public Class FrmSmsDurumRapor
                     Exit Do
                 End If
 
-                Dim thedata As String() = line.Split(New Char() {Chr(9)})
+                Dim thedata As String() = line.Split(New Char() {ControlChars.Tab})
                 If thedata.Length < 12 Then Continue Do
 
                 ListSecili.Items.Add(thedata(0))

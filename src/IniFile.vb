@@ -86,7 +86,7 @@ Public Class IniFile
         ' With a 1024-char buffer (room for a protected password), longer values come back
         ' truncated. A missing key, section or file gives "", because the default is empty.
         Dim temp As New StringBuilder(1024)
-        Dim i As Integer = GetPrivateProfileString(section, key, "", temp, 1024, Path)
+        GetPrivateProfileString(section, key, "", temp, temp.Capacity, Path)
         Return temp.ToString()
     End Function
 
