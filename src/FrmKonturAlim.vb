@@ -38,14 +38,14 @@ Public Class FrmKonturAlim
         Dim TheFile As IniFile
         TheFile = New IniFile(UserProfile & "\TheFile.ini")
 
-        Dim LcAccsValue As String
-        LcAccsValue = TheFile.ReadValue("sms", "kullanici")
+        Dim LcDeger As String
+        LcDeger = TheFile.ReadValue("sms", "kullanici")
 
-        txtSMSKullanici.Text = LcAccsValue
+        txtSMSKullanici.Text = LcDeger
 
-        LcAccsValue = TheFile.ReadValue("sms", "sifre")
+        LcDeger = TheFile.ReadValue("sms", "sifre")
 
-        txtSMSSifre.Text = FcSifreCoz(LcAccsValue)
+        txtSMSSifre.Text = FcSifreCoz(LcDeger)
 
         'Burda kontör alımlarını kontrol ediyoruz. kullanıcı daha önce kontör almışsa bunu bir txt kutuda gösteriyoruz.
         Dim SonucSms As String

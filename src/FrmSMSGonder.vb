@@ -27,10 +27,10 @@ Public Class FrmSMSGonder
         PbVeriAnalizi()
     End Sub
     Public Function FcSendMesajTag(ByVal LcKullanici As String, ByVal LcSifre As String, ByVal LcMesaj As String, ByVal LcTarih As String, ByVal LcOrjinator As String) As String
-        Dim LcChace As String
+        Dim LcXMLDetay As String
         Dim LcGrupMesaj As String = ""
         LcMesaj = FcMesajKarakterDuzelt(LcMesaj)
-        LcChace = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & System.Security.SecurityElement.Escape(LcKullanici) & "' pwd='" & System.Security.SecurityElement.Escape(LcSifre) & "' org='" & System.Security.SecurityElement.Escape(LcOrjinator) & "' tarih='" & System.Security.SecurityElement.Escape(LcTarih) & "'>"
+        LcXMLDetay = "<?xml version='1.0' encoding='UTF-8'?><smspack ka='" & System.Security.SecurityElement.Escape(LcKullanici) & "' pwd='" & System.Security.SecurityElement.Escape(LcSifre) & "' org='" & System.Security.SecurityElement.Escape(LcOrjinator) & "' tarih='" & System.Security.SecurityElement.Escape(LcTarih) & "'>"
         For i As Integer = 0 To ListSecili.Items.Count - 1
             If ListSecili.Items(i).Checked Then
                 Dim xMesaj As String = LcMesaj
@@ -54,9 +54,9 @@ Public Class FrmSMSGonder
 
             End If
         Next
-        LcChace &= LcGrupMesaj & "</smspack>"
+        LcXMLDetay &= LcGrupMesaj & "</smspack>"
 
-        Return XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcChace)
+        Return XMLPOST("https://smsgw.mutlucell.com/smsgw-ws/sndblkex", LcXMLDetay)
     End Function
     Public Sub PbAnaliz()
         On Error Resume Next
@@ -162,9 +162,9 @@ Public Class FrmSMSGonder
         If Fc_KullaniciKontrol() = False Then
             Exit Sub
         End If
-        Dim FrmKonturAlinsi As New FrmKonturAlim
-        FrmKonturAlinsi.LcKullaniciKod = txtSMSKullanici.Text
-        FrmKonturAlinsi.Show()
+        Dim geciciFrmKonturAlim As New FrmKonturAlim
+        geciciFrmKonturAlim.LcKullaniciKod = txtSMSKullanici.Text
+        geciciFrmKonturAlim.Show()
     End Sub
 
     Private Sub CmdSmsGonder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdSmsGonder.Click
@@ -254,9 +254,9 @@ Public Class FrmSMSGonder
         Dim strSoyad As String
         Dim i As Integer = 0
         Dim Satir As Integer
-        Dim chaceAlan As String
+        Dim LcHucre As String
         Dim Sayac As Integer
-        Dim IFrmDataProgress As FrmDataProgress
+        Dim geciciFrmDataProgress As FrmDataProgress
         ListSecili.View = View.Details
         If txtSatirCell.Text = "" Or txtSatirCell.Text = "0" Then txtSatirCell.Text = 0
         Satir = 1 + CInt(txtSatirCell.Text)
@@ -269,32 +269,32 @@ Public Class FrmSMSGonder
         End If
         ListSecili.Items.Clear()
 
-        IFrmDataProgress = New FrmDataProgress
-        IFrmDataProgress.Show()
+        geciciFrmDataProgress = New FrmDataProgress
+        geciciFrmDataProgress.Show()
 
-        IFrmDataProgress.DataSayac.Minimum = 0
-        IFrmDataProgress.DataSayac.Maximum = Sayac
+        geciciFrmDataProgress.DataSayac.Minimum = 0
+        geciciFrmDataProgress.DataSayac.Maximum = Sayac
 
 
         For Satir = Satir To Sayac + 1
-            IFrmDataProgress.DataSayac.Value = Satir
-            If IFrmDataProgress.Vazgec.Text = 1 Then Exit Sub
+            geciciFrmDataProgress.DataSayac.Value = Satir
+            If geciciFrmDataProgress.Vazgec.Text = 1 Then Exit Sub
             Application.DoEvents()
             strGsm1 = ""
             strGsm2 = ""
             strAd = ""
             strSoyad = ""
-            chaceAlan = txtCepCell.Text & Satir.ToString
+            LcHucre = txtCepCell.Text & Satir.ToString
 
-            If LcSheet.Range(chaceAlan).RowHeight = 0 Or Len(LcSheet.Range(chaceAlan).Value) = 0 Then
+            If LcSheet.Range(LcHucre).RowHeight = 0 Or Len(LcSheet.Range(LcHucre).Value) = 0 Then
             Else
                 If txtCepCell.Text.Length > 0 Then
-                    chaceAlan = txtCepCell.Text & Satir.ToString
-                    If LcSheet.Range(chaceAlan).Value.ToString.Length >= 10 Then strGsm1 = FcKarakterDuzelt(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtCepCell.Text & Satir.ToString
+                    If LcSheet.Range(LcHucre).Value.ToString.Length >= 10 Then strGsm1 = FcKarakterDuzelt(LcSheet.Range(LcHucre).Text)
                 End If
                 If txtCepCell2.Text.Length > 0 Then
-                    chaceAlan = txtCepCell2.Text & Satir.ToString
-                    If LcSheet.Range(chaceAlan).Value.ToString.Length >= 10 Then strGsm2 = FcKarakterDuzelt(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtCepCell2.Text & Satir.ToString
+                    If LcSheet.Range(LcHucre).Value.ToString.Length >= 10 Then strGsm2 = FcKarakterDuzelt(LcSheet.Range(LcHucre).Text)
                     If strGsm2.Length >= 10 Then strGsm1 = strGsm1 & ";" & strGsm2
                 End If
                 If strGsm1.Length < 10 Then Continue For
@@ -308,45 +308,45 @@ Public Class FrmSMSGonder
 
 
                 If txtAdCell.Text.Length > 0 Then
-                    chaceAlan = txtAdCell.Text & Satir.ToString
-                    strAd = LcSheet.Range(chaceAlan).Text
+                    LcHucre = txtAdCell.Text & Satir.ToString
+                    strAd = LcSheet.Range(LcHucre).Text
                 End If
 
                 If txtSoyadCell.Text.Length > 0 Then
-                    chaceAlan = txtSoyadCell.Text & Satir.ToString
-                    strSoyad = LcSheet.Range(chaceAlan).Text
+                    LcHucre = txtSoyadCell.Text & Satir.ToString
+                    strSoyad = LcSheet.Range(LcHucre).Text
                 End If
                 strAd = Trim(strAd & " " & strSoyad)
                 ListSecili.Items(i).SubItems.Add(strAd)
                 '----------------------ÖZEL ALAN EKLEME KISMI---------------------
 
                 If txtOzel1Cell.Text.Length > 0 Then
-                    chaceAlan = txtOzel1Cell.Text & Satir.ToString
-                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtOzel1Cell.Text & Satir.ToString
+                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(LcHucre).Text)
                 Else
                     ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel2Cell.Text.Length > 0 Then
-                    chaceAlan = txtOzel2Cell.Text & Satir.ToString
-                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtOzel2Cell.Text & Satir.ToString
+                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(LcHucre).Text)
                 Else
                     ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel3Cell.Text.Length > 0 Then
-                    chaceAlan = txtOzel3Cell.Text & Satir.ToString
-                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtOzel3Cell.Text & Satir.ToString
+                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(LcHucre).Text)
                 Else
                     ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel4Cell.Text.Length > 0 Then
-                    chaceAlan = txtOzel4Cell.Text & Satir.ToString
-                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtOzel4Cell.Text & Satir.ToString
+                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(LcHucre).Text)
                 Else
                     ListSecili.Items(i).SubItems.Add("")
                 End If
                 If txtOzel5Cell.Text.Length > 0 Then
-                    chaceAlan = txtOzel5Cell.Text & Satir.ToString
-                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(chaceAlan).Text)
+                    LcHucre = txtOzel5Cell.Text & Satir.ToString
+                    ListSecili.Items(i).SubItems.Add(LcSheet.Range(LcHucre).Text)
                 Else
                     ListSecili.Items(i).SubItems.Add("")
                 End If
@@ -357,7 +357,7 @@ Public Class FrmSMSGonder
             End If
         Next
         txtKayitSayisi.Text = ListSecili.Items.Count.ToString & ". Adet Kayıt Bulunmuştur."
-        IFrmDataProgress.Close()
+        geciciFrmDataProgress.Close()
     End Sub
     Public Sub PbListHazirMesaj()
         ListHazirMesaj.View = View.Details

@@ -23,40 +23,40 @@ Public Class FrmSablonlar
 
     Public Sub PbHtmlGetir(ByVal LcDeger As String)
         On Error GoTo Hata
-        Dim md1 As New System.Data.SqlClient.SqlConnection("Data Source=203.0.113.10;Initial Catalog=YOUR_DATABASE; User Id=YOUR_USER_ID;" + _
+        Dim Cn As New System.Data.SqlClient.SqlConnection("Data Source=203.0.113.10;Initial Catalog=YOUR_DATABASE; User Id=YOUR_USER_ID;" + _
                                "Password=YOUR_PASSWORD")
-        md1.ConnectionString = FcSunucuAyari(md1.ConnectionString, "203.0.113.10", "sql")
+        Cn.ConnectionString = FcSunucuAyari(Cn.ConnectionString, "203.0.113.10", "sql")
 
-        md1.Open()
+        Cn.Open()
 
-        Dim mz2 As SqlDataAdapter = New SqlDataAdapter( _
-          "Select * From TblHtmlPage Where HtmlKod=@HtmlKod", md1)
+        Dim daHtml As SqlDataAdapter = New SqlDataAdapter( _
+          "Select * From TblHtmlPage Where HtmlKod=@HtmlKod", Cn)
         ' Templates are stored under their file name, so "agricolture3" is looked up as
         ' "agricolture3.htm".
-        mz2.SelectCommand.Parameters.AddWithValue("@HtmlKod", LcDeger + ".htm")
+        daHtml.SelectCommand.Parameters.AddWithValue("@HtmlKod", LcDeger + ".htm")
 
-        Dim table2 As DataTable = New DataTable()
+        Dim HtmlTable As DataTable = New DataTable()
 
-        mz2.Fill(table2)
+        daHtml.Fill(HtmlTable)
 
         ' Only the first match is used. With no match, the editor and TextBox1 keep their previous
         ' content.
-        If table2.Rows.Count > 0 Then
-            WinFormHtmlEditor1.BodyHtml = table2.Rows(0).Item("HtmlTemp")
+        If HtmlTable.Rows.Count > 0 Then
+            WinFormHtmlEditor1.BodyHtml = HtmlTable.Rows(0).Item("HtmlTemp")
             ' The hidden TextBox1 holds the template as loaded, and the Outlook button reads it
             ' from there.
-            TextBox1.Text = table2.Rows(0).Item("HtmlTemp")
+            TextBox1.Text = HtmlTable.Rows(0).Item("HtmlTemp")
         End If
 
-        mz2.Dispose()
-        md1.Dispose()
+        daHtml.Dispose()
+        Cn.Dispose()
 
         Exit Sub
 Hata:
         MsgBox("Şablonunuz İndirilirken Hata Oluştu." & vbCrLf & _
  "İnternet bağlantı veya torviro yazılım evi server bağlantı hatası. Lütfen internetinizi kontrol ediniz...", MsgBoxStyle.Information, "Uyarı")
-        If mz2 IsNot Nothing Then mz2.Dispose()
-        md1.Dispose()
+        If daHtml IsNot Nothing Then daHtml.Dispose()
+        Cn.Dispose()
 
     End Sub
 

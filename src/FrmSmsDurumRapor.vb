@@ -179,18 +179,18 @@ Public Class FrmSmsDurumRapor
         Dim wb As Excel.Workbook
         Dim ws As Excel.Worksheet
         Dim m As Integer = 1
-        Dim sayac As Integer = 0
+        Dim LcPaketId As Integer = 0
 
         If ListSecili.Items.Count = 0 Then
             MsgBox("Lütfen ilk önce durum rapor bilgisini getirin.", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
-        sayac = ListSecili.SelectedItems(0).Text
-        If sayac = 0 Then
+        LcPaketId = ListSecili.SelectedItems(0).Text
+        If LcPaketId = 0 Then
             MsgBox("Lütfen bir paket seçimi yapınız", MsgBoxStyle.Information, "Uyarı")
             Exit Sub
         End If
-        Dim Donus As String = ModuleSMSGonder.SmsPaketDurumRapor(txtSMSKullanici.Text, txtSMSSifre.Text, sayac.ToString)
+        Dim Donus As String = ModuleSMSGonder.SmsPaketDurumRapor(txtSMSKullanici.Text, txtSMSSifre.Text, LcPaketId.ToString)
         If Donus Is Nothing Then Exit Sub
 
         If Donus = "53" Or Donus = "23" Then
@@ -219,7 +219,7 @@ Public Class FrmSmsDurumRapor
 
                 ws.Range("A" & (m + 1).ToString).Value = thedata(0)
                 ws.Range("B" & (m + 1).ToString).Value = FcSMSDetayDurum(thedata(1))
-                ws.Range("C" & (m + 1).ToString).Value = sayac
+                ws.Range("C" & (m + 1).ToString).Value = LcPaketId
                 m += 1
 
             Loop
