@@ -38,7 +38,7 @@ Partial Class FrmTopluMail
         Me.txtSMTPPort = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.cmdMailTest = New System.Windows.Forms.Button()
-        Me.cmdAyarlarKardet = New System.Windows.Forms.Button()
+        Me.cmdAyarlarKaydet = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label7 = New System.Windows.Forms.Label()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -202,18 +202,18 @@ Partial Class FrmTopluMail
         Me.cmdMailTest.Text = "Mail Tanımlarını" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Test Et !"
         Me.cmdMailTest.UseVisualStyleBackColor = False
         '
-        'cmdAyarlarKardet
+        'cmdAyarlarKaydet
         '
-        Me.cmdAyarlarKardet.BackColor = System.Drawing.Color.Teal
-        Me.cmdAyarlarKardet.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.cmdAyarlarKardet.Font = New System.Drawing.Font("Lucida Sans", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdAyarlarKardet.ForeColor = System.Drawing.Color.White
-        Me.cmdAyarlarKardet.Location = New System.Drawing.Point(438, 266)
-        Me.cmdAyarlarKardet.Name = "cmdAyarlarKardet"
-        Me.cmdAyarlarKardet.Size = New System.Drawing.Size(192, 46)
-        Me.cmdAyarlarKardet.TabIndex = 9
-        Me.cmdAyarlarKardet.Text = "Mail Ayarlarını " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Kaydetmek İçin Tıklayın!"
-        Me.cmdAyarlarKardet.UseVisualStyleBackColor = False
+        Me.cmdAyarlarKaydet.BackColor = System.Drawing.Color.Teal
+        Me.cmdAyarlarKaydet.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.cmdAyarlarKaydet.Font = New System.Drawing.Font("Lucida Sans", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdAyarlarKaydet.ForeColor = System.Drawing.Color.White
+        Me.cmdAyarlarKaydet.Location = New System.Drawing.Point(438, 266)
+        Me.cmdAyarlarKaydet.Name = "cmdAyarlarKaydet"
+        Me.cmdAyarlarKaydet.Size = New System.Drawing.Size(192, 46)
+        Me.cmdAyarlarKaydet.TabIndex = 9
+        Me.cmdAyarlarKaydet.Text = "Mail Ayarlarını " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Kaydetmek İçin Tıklayın!"
+        Me.cmdAyarlarKaydet.UseVisualStyleBackColor = False
         '
         'PictureBox1
         '
@@ -245,7 +245,7 @@ Partial Class FrmTopluMail
         Me.ClientSize = New System.Drawing.Size(637, 315)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.cmdAyarlarKardet)
+        Me.Controls.Add(Me.cmdAyarlarKaydet)
         Me.Controls.Add(Me.cmdMailTest)
         Me.Controls.Add(Me.txtSPA)
         Me.Controls.Add(Me.txtSSL)
@@ -287,7 +287,7 @@ Partial Class FrmTopluMail
     Friend WithEvents txtSMTPPort As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents cmdMailTest As System.Windows.Forms.Button
-    Friend WithEvents cmdAyarlarKardet As System.Windows.Forms.Button
+    Friend WithEvents cmdAyarlarKaydet As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
 End Class

@@ -79,7 +79,7 @@ Public Class FrmTopluMail
 
     End Sub
 
-    Private Sub cmdAyarlarKardet_Click(sender As System.Object, e As System.EventArgs) Handles cmdAyarlarKardet.Click
+    Private Sub cmdAyarlarKaydet_Click(sender As System.Object, e As System.EventArgs) Handles cmdAyarlarKaydet.Click
         If Not FcBosKontrol() Then
             Exit Sub
         Else

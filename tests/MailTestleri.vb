@@ -27,7 +27,7 @@ Public Class MailTestleri
         Dim LcForm = SeritTikla(Of FrmTopluMail)(LcHost, "eMail Ayarları")
         PbAyarlariDoldur(LcForm, "bulten@deniz.com")
         Using LcKutu As New MesajKutusu()
-            LcForm.cmdAyarlarKardet.PerformClick()
+            LcForm.cmdAyarlarKaydet.PerformClick()
             Assert.Equal({"Mail Ayarları Kayıt İşlemi Gerçekleştirildi."}, LcKutu.Mesajlar)
         End Using
         LcForm.Close()
@@ -45,9 +45,9 @@ Public Class MailTestleri
     Public Sub MailAyarlari_BosAlanVeHataliAdres_MesajlaDurur_KayitYapilmaz()
         Dim LcForm = SeritTikla(Of FrmTopluMail)(ExcelAc("AD"), "eMail Ayarları")
         Using LcKutu As New MesajKutusu()
-            LcForm.cmdAyarlarKardet.PerformClick()
+            LcForm.cmdAyarlarKaydet.PerformClick()
             PbAyarlariDoldur(LcForm, "bulten(at)deniz")
-            LcForm.cmdAyarlarKardet.PerformClick()
+            LcForm.cmdAyarlarKaydet.PerformClick()
             LcForm.txtMailAdres.Text = "bulten@deniz.com"
             LcForm.txtSMTPPort.Text = ""
             LcForm.cmdMailTest.PerformClick()
