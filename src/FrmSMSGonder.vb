@@ -219,10 +219,10 @@ Public Class FrmSMSGonder
         MsgBox("Mesajınızın Gönderim İşlemi Gerçekleştirilmiştir.", MsgBoxStyle.Information, "Uyarı")
     End Sub
     Public Function FcGonderimTarih() As String
-        Return Format(txtMesajTarih.Value, "yyyy") & "-" & Format(txtMesajTarih.Value, "MM") & "-" & Format(txtMesajTarih.Value, "dd") & " " & Format(txtMesajTarih.Value, "HH:mm:00")
+        Return FcDateTime(txtMesajTarih.Value)
     End Function
     Public Function FcBitisTarih() As String
-        Return Format(txtSonMesajTarih.Value, "yyyy") & "-" & Format(txtSonMesajTarih.Value, "MM") & "-" & Format(txtSonMesajTarih.Value, "dd") & " " & Format(txtSonMesajTarih.Value, "HH:mm:00")
+        Return FcDateTime(txtSonMesajTarih.Value)
     End Function
     Public Function Fc_TagVarmi() As Boolean
         Dim LcTagSayisi As Integer = InStr(txtMesaj.Text, "{CepTelefon}") + InStr(txtMesaj.Text, "{isim}") + InStr(txtMesaj.Text, "{OzelAlan1}") + InStr(txtMesaj.Text, "{OzelAlan2}") + InStr(txtMesaj.Text, "{OzelAlan3}") + InStr(txtMesaj.Text, "{OzelAlan4}") + InStr(txtMesaj.Text, "{OzelAlan5}")
